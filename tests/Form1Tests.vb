@@ -1,6 +1,6 @@
 Public Class Form1Tests
 
-    ' J0: the program's own start opens Form1 as its main window and ends once it is closed.
+    ' The program's own start opens Form1 as its main window and ends once it is closed.
     <Fact>
     Public Sub StartOpensForm1AndEndsWhenItCloses()
         Dim aplicacao = CType(Activator.CreateInstance(GetType(Form1).Assembly.GetType("Linq_DataTable.My.MyApplication"), True),
@@ -18,7 +18,7 @@ Public Class Form1Tests
         Assert.IsType(Of Form1)(janela)
     End Sub
 
-    ' J1: once shown, the combo lists every customer's city and shows the first.
+    ' Once shown, the combo lists every customer's city and shows the first.
     <Fact>
     Public Sub LoadListsEveryCustomersCityAndShowsTheFirst()
         Using form As New Form1
@@ -41,7 +41,7 @@ Public Class Form1Tests
         End Using
     End Function
 
-    ' J2: a prefix leaves in the grid exactly the customers whose city starts with it.
+    ' A prefix leaves in the grid exactly the customers whose city starts with it.
     <Fact>
     Public Sub AcessarShowsTheCustomersWhoseCityStartsWithTheText()
         Assert.Equal({"ALFA", "BETA", "GAMA", "IOTA", "TETA"},
