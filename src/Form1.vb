@@ -5,8 +5,8 @@ Public Class Form1
         ' An empty combo text matches every city, so all customers are shown; the match is
         ' case-sensitive.
         Dim clientes = From dados In ConexaoDB.GetDataTable
-                        Where dados.Field(Of String)("City").StartsWith(cboCidade.Text)
-                        Select dados
+                       Where dados.Field(Of String)("City").StartsWith(cboCidade.Text)
+                       Select dados
 
         ' ToTable copies the matching rows, so grid edits stay in that copy.
         dgvDados.DataSource = clientes.AsDataView.ToTable
